@@ -1,0 +1,2 @@
+Partial Class galsareloptDataSet
+End Class
