@@ -650,6 +650,46 @@ Partial Public Class Converter
         End Try
         Return False
     End Function
+    ''' <summary>
+    ''' Moves IndexB past one 32-byte cabinet data record ("Qta Mms"); nothing is kept. It returns
+    ''' True unless an exception occurs.
+    ''' </summary>
+    Private Function ReadCabinetData(ByVal BF() As Byte, ByRef IndexB As Integer, ByVal Version As Integer) As Boolean
+        Try
+            Ins2Log("Converter.ReadCabinetData", "Start procedure")
+            IndexB += 32
+            Ins2Log("Converter.ReadCabinetData", "End procedure")
+            Return True
+        Catch ex As Exception
+            Ins2Log("Converter.ReadCabinetData", "============== EXEPTION  ==============" & ex.Message & vbCr & ex.StackTrace.ToString)
+        End Try
+        Return False
+    End Function
+    ''' <summary>
+    ''' Moves IndexB past one 16-byte auxiliary circuit record ("Qta Mms AuxCircuit"); nothing is
+    ''' kept. It returns True unless an exception occurs.
+    ''' </summary>
+    Private Function ReadAuxCircuit(ByVal BF() As Byte, ByRef IndexB As Integer, ByVal Version As Integer) As Boolean
+        Try
+            Ins2Log("Converter.ReadAuxCircuit", "Start procedure")
+            IndexB += 16
+            Ins2Log("Converter.ReadAuxCircuit", "End procedure")
+            Return True
+        Catch ex As Exception
+            Ins2Log("Converter.ReadAuxCircuit", "============== EXEPTION  ==============" & ex.Message & vbCr & ex.StackTrace.ToString)
+        End Try
+        Return False
+    End Function
+    ''' <summary>
+    ''' Gives the disabled group of a cleared sub-series bit in a sector above 27, numbered sector x
+    ''' 10 + 2 x sub-series (sector 34, sub-series 1 gives 342), and 0 for sectors up to 27.
+    ''' </summary>
+    Private Function GetGroup60_Magg_27(ByVal i1 As Short, ByVal idx As Short) As Integer
+        If i1 > 27 Then
+            Return i1 * 10 + 2 * idx
+        End If
+        Return 0
+    End Function
 #End Region
 #End Region
 End Class

@@ -597,8 +597,9 @@ Partial Public Class Converter
                 ' Walks the cabin's block chain, starting at the catalogue's ID_BLOCCO_START. Each
                 ' pass handles the block in lcCurrent_ID_BLOCCO and moves on to NextBLOCK_ID. The
                 ' loop ends when NextBLOCK_ID comes back 0, so after this method
-                ' lcCurrent_ID_BLOCCO is left at 0.
-                ReturnValue = InsertBLock(lcCurrent_ID_BLOCCO, lcCurrent_ID_BLOCCO, 1, 0, 0, lcCurrent_ID_BLOCCO, N_LINES_counter, currID_BLOCCO, currBLOCK_Z, currBLOCK_MF, currBLOCK_L, Block_Type, NextBLOCK_ID, 0)
+                ' lcCurrent_ID_BLOCCO is left at 0. currID_BLOCCO still holds the project id of the
+                ' block before, which the new block hangs from.
+                ReturnValue = InsertBLock(lcCurrent_ID_BLOCCO, lcCurrent_ID_BLOCCO, 1, 0, 0, currID_BLOCCO, N_LINES_counter, currID_BLOCCO, currBLOCK_Z, currBLOCK_MF, currBLOCK_L, Block_Type, NextBLOCK_ID, 0)
                 If ReturnValue = 0 Then
                     Return False
                 End If

@@ -50,7 +50,7 @@ Partial Public Class Converter
             While 1
                 ' lcId_Blocco is the block to read, and lcReturnNewId_Blocco receives the next
                 ' one. The walk ends when the next id comes back as 0.
-                lcReturn = InsertBLock(lcCurrent_ID_BLOCCO, lcId_Blocco, 1, 0, 0, lcCurrent_ID_BLOCCO, lcL_Count, lcReturnNewId_Blocco, lcZ, lcMf, lcL, lcBlockType, lcReturnLCId_BLOCCO, 0)
+                lcReturn = InsertBLock(lcCurrent_ID_BLOCCO, lcId_Blocco, 1, 0, 0, lcCurrent_ID_BLOCCO, lcL_Count, lcReturnLCId_BLOCCO, lcZ, lcMf, lcL, lcBlockType, lcReturnNewId_Blocco, 0)
                 If lcReturn = 0 Then
                     ' This is a Boolean function, so 0 is returned as False.
                     Return 0
@@ -422,5 +422,257 @@ Partial Public Class Converter
         End Try
     End Function
 
+    ''' <summary>
+    ''' Copies the catalogue block ID_BLOCCO_SRC, with its ANA_PACK and ANA_IO rows, into the preloaded
+    ''' project tables on panel PANEL_ID and links it to ID_BLOCCO_PARENT, the block it hangs from (no
+    ''' link when that is 0 or less). The copy takes the next project id, given back in ID_BLOCCO and
+    ''' ID_BLOCCO_NEW, and keeps the catalogue id in Id_Blocco_REF. Block_Z and Block_MF are the
+    ''' catalogue's Block_Z_Trascinamento and Block_MF_Posizionamento plus DELTA_Z and DELTA_MF, Block_L
+    ''' is Block_L_Posizionamento, Block_Bus is Block_Bus_Trascinamento and Block_N is BLOCK_N; the
+    ''' catalogue's *_Trascinamento and *_Posizionamento texts go into the project's *_REF columns.
+    ''' Block_Chiamata names the next block of the chain, given back in ID_BLOCCO_NEXT (0 at its end).
+    ''' Id_WMF_Block_Custom is WMF_BLOCK_CUSTOM, or the catalogue's default block when that is 0.
+    ''' </summary>
+    Private Function InsertBLock(ByRef ID_BLOCCO As Integer, ByVal ID_BLOCCO_SRC As Integer, ByVal PANEL_ID As Integer, _
+                                 ByVal DELTA_Z As Integer, ByVal DELTA_MF As Integer, ByVal ID_BLOCCO_PARENT As Integer, _
+                                 ByVal BLOCK_N As Integer, ByRef ID_BLOCCO_NEW As Integer, ByRef BLOCK_Z As Integer, _
+                                 ByRef BLOCK_MF As Integer, ByRef BLOCK_L As Integer, ByRef Block_Type As String, _
+                                 ByRef ID_BLOCCO_NEXT As Integer, ByVal WMF_BLOCK_CUSTOM As Integer) As Boolean
+        Try
+            Ins2Log("Converter.InsertBLock", "Start procedure")
+            Dim lcSrc As DataRow = lcdtANA_BLOCCO_SRC.Rows.Find(ID_BLOCCO_SRC)
+            If lcSrc Is Nothing Then
+                Throw New System.Exception("Block not found Id_Blocco:" & ID_BLOCCO_SRC)
+            End If
+            ' The new id is kept in a local, because a query cannot use the ByRef parameters.
+            Dim lcID_BLOCCO As Integer = lcANA_BLOCCODataTable.Rows.Count + 1
+            ID_BLOCCO = lcID_BLOCCO
+            ID_BLOCCO_NEW = lcID_BLOCCO
+            Block_Type = lcSrc("Block_Type").ToString
+            BLOCK_Z = Val(lcSrc("Block_Z_Trascinamento").ToString) + DELTA_Z
+            BLOCK_MF = Val(lcSrc("Block_MF_Posizionamento").ToString) + DELTA_MF
+            BLOCK_L = Val(lcSrc("Block_L_Posizionamento").ToString)
+            ID_BLOCCO_NEXT = Val(lcSrc("Block_Chiamata").ToString)
+
+            Dim lcBlock As DataRow = lcANA_BLOCCODataTable.NewRow
+            For Each lcColumn As String In New String() {"Descri_Blocco", "Block_Type", "Block_Cancellabile", "Block_Chiamata", "Block_Isolante", "Block_Categoria_Posizionamento", "Block_Max_IO_Contemporanei", "Block_Top", "Block_Left", "Block_Width", "Block_Height", "Id_WMF_Block_Default", "Block_Selezionabile", "ID_SYMBOL"}
+                lcBlock(lcColumn) = lcSrc(lcColumn)
+            Next
+            For Each lcColumn As String In New String() {"Block_Bus_Trascinamento", "Block_Z_Trascinamento", "Block_N_Forzato__Trascinamento", "Block_MF_Posizionamento", "Block_L_Posizionamento"}
+                lcBlock(lcColumn & "_REF") = lcSrc(lcColumn)
+            Next
+            lcBlock("Id_Blocco") = lcID_BLOCCO
+            lcBlock("Id_Blocco_REF") = ID_BLOCCO_SRC
+            lcBlock("Block_Bus") = Val(lcSrc("Block_Bus_Trascinamento").ToString)
+            lcBlock("Block_Z") = BLOCK_Z
+            lcBlock("Block_N") = BLOCK_N
+            lcBlock("Block_MF") = BLOCK_MF
+            lcBlock("Block_L") = BLOCK_L
+            lcBlock("Id_WMF_Block_Custom") = If(WMF_BLOCK_CUSTOM = 0, lcSrc("Id_WMF_Block_Default"), WMF_BLOCK_CUSTOM)
+            lcBlock("PANEL_ID") = PANEL_ID
+            ' Each pack of the block is copied under the next project id, with the panel as its system.
+            For Each lcPack As DataRow In From r In lcdtANA_PACK_SRC Where r("Id_Blocco") = ID_BLOCCO_SRC
+                lcBlock("Id_Pack") = lcANA_PACKDataTable.Rows.Count + 1
+                lcANA_PACKDataTable.AddANA_PACKRow(lcBlock("Id_Pack"), PANEL_ID, lcPack("ID_Pack"), lcPack("Descri_Pack"))
+            Next
+            lcANA_BLOCCODataTable.Rows.Add(lcBlock)
+            For Each lcIO As DataRow In From r In lcdtANA_IO_SRC Where r("Id_Blocco") = ID_BLOCCO_SRC
+                Dim lcNewIO As DataRow = lcANA_IODataTable.NewRow
+                For Each lcColumn As DataColumn In lcdtANA_IO_SRC.Columns
+                    lcNewIO(lcColumn.ColumnName) = lcIO(lcColumn)
+                Next
+                lcNewIO("Id_Blocco") = lcID_BLOCCO
+                lcNewIO("IO_BUS_REF") = lcIO("IO_BUS")
+                lcNewIO("IO_Z_REF") = lcIO("IO_Z")
+                lcNewIO("IO_N_REF") = lcIO("IO_N")
+                lcANA_IODataTable.Rows.Add(lcNewIO)
+            Next
+            ' The link runs from the first OUT connection of the block above to the first IN
+            ' connection of the new one, 0 where a block has none.
+            If ID_BLOCCO_PARENT > 0 Then
+                Dim lcIO_OUT As Integer = (From r In lcANA_IODataTable Where r("Id_Blocco") = ID_BLOCCO_PARENT And r("IO_InOut") = "OUT" Select CInt(r("Id_IO"))).FirstOrDefault
+                Dim lcIO_IN As Integer = (From r In lcANA_IODataTable Where r("Id_Blocco") = lcID_BLOCCO And r("IO_InOut") = "IN" Select CInt(r("Id_IO"))).FirstOrDefault
+                lcCurrent_ID_LINK += 1
+                lcANA_LINKDataTable.AddANA_LINKRow(lcCurrent_ID_LINK, ID_BLOCCO_PARENT, lcIO_OUT, lcID_BLOCCO, lcIO_IN, False, False, False)
+            End If
+            Ins2Log("Converter.InsertBLock", "End procedure")
+            Return True
+        Catch ex As System.Exception
+            Ins2Log("Converter.InsertBLock", String.Concat("============== EXEPTION  ==============", ex.Message, vbCr, ex.StackTrace.ToString))
+            Return False
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Converts every device of lcDicDevices, in order, into one TIS_PRODUCT_LEGEND_DATI row whose
+    ''' PRODUCT_ID is the device's block, raising ImportDevice for each. A device that the cabin step has
+    ''' not placed gets the catalogue block of its converted symbol through InsertBLock, at its
+    ''' FIXED_BLOCK_MF on its panel, hanging from its parent's block. An article that no table holds
+    ''' goes into lcItemNotConverted, a busbar key that TIS_BLINDO_ZUCCHINI lacks puts the device's ID
+    ''' into lcWarningBlindo, and of the GE devices only the first is kept, its block in lcID_BLOCCO_GE.
+    ''' </summary>
+    Private Function Insert2TIS_PRODUCT_LEGEND_DATI() As Boolean
+        Try
+            Ins2Log("Converter.Insert2TIS_PRODUCT_LEGEND_DATI", "Start procedure")
+            Dim lcTIS_PRODUCT_LEGEND_DATITableAdapter As New TIS_PRODUCT_LEGEND_DATITableAdapter
+            lcTIS_PRODUCT_LEGEND_DATITableAdapter.Connection.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + lcDBProjectPathWorking
+            lcWarningBlindo.Clear()
+            lcID_BLOCCO_GE = -1
+            For lcInd As Integer = 0 To lcDicDevices.GetUpperBound(0)
+                Dim lcDevice As Dictionary(Of String, Object) = lcDicDevices(lcInd)
+                RaiseEvent ImportDevice(lcInd + 1, lcDicDevices.Length)
+                ' Only the first GE device of the plant is converted.
+                If lcDevice("GE") = 1 Then
+                    lcWarningGeDeleted += 1
+                    If lcWarningGeDeleted > 1 Then Continue For
+                End If
+                Dim lcPanel As Dictionary(Of String, Object) = lcDicPanels(lcDevice("PANEL_ID") - 1)
+
+                Dim lcSymbol51 As Integer = lcDevice("ID_SYMBOL")
+                Dim lcArticle As String = lcDevice("ARTICLE")
+                Dim lcDiff As String = lcDevice("DIFF")
+                Dim lcCorrispondenza As DataRow = (From r In lcdtTabellacorrispondenze_51_70_SRC Where r("SEGNO_IN") = lcSymbol51 And r("ART_IN") = lcArticle And r("DIFF_IN") = lcDiff).FirstOrDefault
+                If lcCorrispondenza IsNot Nothing Then
+                    lcSymbol51 = lcCorrispondenza("SEGNO_OUT")
+                    lcArticle = lcCorrispondenza("ART_OUT")
+                    lcDiff = lcCorrispondenza("DIFF_OUT")
+                End If
+
+                Dim lcArticleDefined As Boolean = False
+                Dim lcID_ELECTRONIC, lcID_POLES, lcID_ADJUSTING_PHASE_CALIBRATION, lcID_ADJUSTING_MAGNETIC, lcID_RESIDUAL_CURRENT, lcGROUP, lcPROTEZIONE_NEUTRO As Integer
+                Dim lcDESCRI_ART As String = ""
+                Dim lcBACK_UP_SELE As String = ""
+                Dim lcRATED_CURRENT, lcRATED_CURRENT_N As Double
+                Dim lcPI As Single = 0
+                Select Case GetDatabyART_DIFF(lcArticle, lcDiff, lcArticleDefined, lcID_ELECTRONIC, lcID_POLES, lcDESCRI_ART, lcID_ADJUSTING_PHASE_CALIBRATION, lcRATED_CURRENT, lcRATED_CURRENT_N, lcID_ADJUSTING_MAGNETIC, lcID_RESIDUAL_CURRENT, lcBACK_UP_SELE, lcGROUP, lcPROTEZIONE_NEUTRO, CStr(lcPanel("Standard_947_898")), lcPanel("I_ICU_ICS"), lcPI)
+                    Case enGetDatabyART_DIFF.ArtNotFound
+                        lcItemNotConverted.Add(If(lcDiff = "", lcArticle, lcArticle & "+" & lcDiff))
+                    Case enGetDatabyART_DIFF.DataError
+                        Return False
+                End Select
+
+                ' An unknown symbol keeps its old number and the catalogue's default block.
+                Dim lcID_SYMBOL As Integer = lcSymbol51
+                Dim lcId_WMF_Block_Default As Integer = 0
+                Dim lcId_WMF_Block_Custom As Integer = 0
+                If Not ConvertionID_SYMBOL(lcSymbol51, lcID_ELECTRONIC, lcID_SYMBOL, lcId_WMF_Block_Default, lcId_WMF_Block_Custom) Then
+                    lcID_SYMBOL = lcSymbol51
+                    lcId_WMF_Block_Custom = 0
+                End If
+
+                If lcDevice("ID_BLOCCO") = -1 Then
+                    Dim lcID_BLOCCO_SRC As Integer = (From r In lcdtANA_BLOCCO_SRC Where r("ID_SYMBOL") = lcID_SYMBOL Select CInt(r("Id_Blocco"))).FirstOrDefault
+                    Dim lcParentBlock As Integer = 0
+                    If lcDevice("Padre") > 0 Then lcParentBlock = lcDicDevices(lcDevice("Padre") - 1)("ID_BLOCCO")
+                    Dim lcID_BLOCCO, lcZ, lcMf, lcL, lcNext As Integer
+                    Dim lcBlockType As String = ""
+                    If Not InsertBLock(lcID_BLOCCO, lcID_BLOCCO_SRC, lcDevice("PANEL_ID"), 0, lcDevice("FIXED_BLOCK_MF"), lcParentBlock, 0, lcID_BLOCCO, lcZ, lcMf, lcL, lcBlockType, lcNext, lcId_WMF_Block_Custom) Then
+                        Return False
+                    End If
+                    lcDevice("ID_BLOCCO") = lcID_BLOCCO
+                    lcDevice("BLOCK_Z") = lcZ
+                    lcDevice("BLOCK_MF") = lcMf
+                    lcDevice("BLOCK_L") = lcL
+                    lcDevice("Block_Type") = lcBlockType
+                End If
+                If lcDevice("GE") = 1 Then lcID_BLOCCO_GE = lcDevice("ID_BLOCCO")
+
+                Dim lcNOME_FILE As String = ""
+                If Not MakeAccessorio4Device(lcGROUP, lcDevice("QtaCont"), lcDevice("QtaScat"), lcDevice("Access1"), lcDevice("Access2"), lcDevice("ID_BLOCCO"), lcNOME_FILE) Then
+                    Return False
+                End If
+                lcANA_BLOCCODataTable.FindById_Blocco(lcDevice("ID_BLOCCO"))("WMF_ACCESSORI") = lcNOME_FILE
+
+                ' The cable's material comes from its TIS_CABLES row, a busbar's from its key.
+                Dim lcMATERIAL As String = (From r In lcdtTIS_CABLES_SRC Where r("ID_CABLE_TYPE") = lcDevice("ID_CABLE_TYPE") And r("ID_INSTALLATION_TYPE") = lcDevice("ID_INSTALLATION_TYPE") Select CStr(r("MATERIAL"))).FirstOrDefault
+                Dim lcKEY_BLINDO As String = Nothing
+                Dim lcBLINDO_KEY As String = Nothing
+                If lcDevice.ContainsKey("KEYBLIND") Then
+                    lcKEY_BLINDO = lcDevice("KEYBLIND")
+                    Dim lcBlindo As DataRow = lcdtTIS_BLINDO_ZUCCHINI_SRC.Rows.Find(lcKEY_BLINDO)
+                    If lcBlindo Is Nothing Then
+                        lcWarningBlindo.Add(lcDevice("ID"))
+                    Else
+                        lcBLINDO_KEY = lcBlindo("KEY")
+                        lcMATERIAL = lcBlindo("MATERIAL")
+                    End If
+                End If
+
+                Dim lcK_TEMP As Double = 0
+                Dim lcK_GROUPING As Integer = 1
+                Dim lcUseN_PASS, lcUseDist As Boolean
+                If Not GetK_TEMP_GROUPING(lcPanel("Standard_947_898"), lcDevice("ID_CABLE_TYPE"), lcDevice("ID_INSTALLATION_GROUP"), lcDevice("ID_INSTALLATION_TYPE"), lcDevice("LINK_TO_INSULATOR"), lcMATERIAL, lcDevice("Temperature"), lcDevice("GROUPED_CIRCUITS"), lcDevice("NPASS"), lcDevice("Dist"), lcDevice("ID_POLES"), lcK_TEMP, lcK_GROUPING, lcUseN_PASS, lcUseDist) Then
+                    Return False
+                End If
+
+                lcTIS_PRODUCT_LEGEND_DATITableAdapter.Insert(PRODUCT_ID:=lcDevice("ID_BLOCCO"), TRF:=lcDevice("N_TRF"), GE:=lcDevice("GE"), VOLTAGE_3F:=lcDicPlant("Voltage_3F"), PE_N_SEPARATED:=False, _
+                    Description:=lcDevice("Description"), NOTE:=lcDevice("NOTE"), LINE_PHASES:=lcDevice("LINE_PHASES"), ID_CARICO:=Nothing, POWER:=lcDevice("POWER"), KU:=lcDevice("KU"), KC:=lcDevice("KC"), _
+                    REAL_POWER:=Nothing, UNITA:=lcDevice("UNITA"), CURRENT:=lcDevice("CURRENT"), COS_PHI_MEDIO:=lcDevice("COS_PHI_MEDIO"), RENDIMENTO:=Nothing, ARMONICHE:=False, _
+                    RATED_POWER_P:=Nothing, RATED_POWER_Q:=Nothing, SFASAMENTO_L1:=Nothing, SFASAMENTO_L2:=Nothing, SFASAMENTO_L3:=Nothing, _
+                    REAL_CURRENT_L1:=Nothing, REAL_CURRENT_L2:=Nothing, REAL_CURRENT_L3:=Nothing, REAL_CURRENT_N:=Nothing, COS_PHI_L1:=Nothing, COS_PHI_L2:=Nothing, COS_PHI_L3:=Nothing, _
+                    I_L1_A:=Nothing, I_L2_A:=Nothing, I_L3_A:=Nothing, I_L1_R:=Nothing, I_L2_R:=Nothing, I_L3_R:=Nothing, SIN_PHI_L1:=Nothing, SIN_PHI_L2:=Nothing, SIN_PHI_L3:=Nothing, _
+                    ICC_MAX_BEGIN_OF_LINE:=Nothing, ICC_MAX_END_OF_LINE:=Nothing, ICC_FF_MAX_BEGIN_OF_LINE:=Nothing, ICC_FF_MAX_END_OF_LINE:=Nothing, _
+                    ICC_FN_MAX_BEGIN_OF_LINE:=Nothing, ICC_FN_MAX_END_OF_LINE:=Nothing, ICC_FPE_MAX_BEGIN_OF_LINE:=Nothing, ICC_FPE_MAX_END_OF_LINE:=Nothing, _
+                    ICC_FPEN_MAX_BEGIN_OF_LINE:=Nothing, ICC_FPEN_MAX_END_OF_LINE:=Nothing, ICC_FF_MIN_BEGIN_OF_LINE:=Nothing, ICC_FF_MIN_END_OF_LINE:=Nothing, _
+                    ICC_FN_MIN_BEGIN_OF_LINE:=Nothing, ICC_FN_MIN_END_OF_LINE:=Nothing, ICC_FPE_MIN_BEGIN_OF_LINE:=Nothing, ICC_FPE_MIN_END_OF_LINE:=Nothing, _
+                    ICC_FPEN_MIN_BEGIN_OF_LINE:=Nothing, ICC_FPEN_MIN_END_OF_LINE:=Nothing, ICC_MAX_BEGIN_OF_LINE_GE:=Nothing, ICC_MAX_END_OF_LINE_GE:=Nothing, _
+                    ICC_FF_MAX_BEGIN_OF_LINE_GE:=Nothing, ICC_FF_MAX_END_OF_LINE_GE:=Nothing, ICC_FN_MAX_BEGIN_OF_LINE_GE:=Nothing, ICC_FN_MAX_END_OF_LINE_GE:=Nothing, _
+                    ICC_FPE_MAX_BEGIN_OF_LINE_GE:=Nothing, ICC_FPE_MAX_END_OF_LINE_GE:=Nothing, ICC_FPEN_MAX_BEGIN_OF_LINE_GE:=Nothing, ICC_FPEN_MAX_END_OF_LINE_GE:=Nothing, _
+                    ICC_FF_MIN_BEGIN_OF_LINE_GE:=Nothing, ICC_FF_MIN_END_OF_LINE_GE:=Nothing, ICC_FN_MIN_BEGIN_OF_LINE_GE:=Nothing, ICC_FN_MIN_END_OF_LINE_GE:=Nothing, _
+                    ICC_FPE_MIN_BEGIN_OF_LINE_GE:=Nothing, ICC_FPE_MIN_END_OF_LINE_GE:=Nothing, ICC_FPEN_MIN_BEGIN_OF_LINE_GE:=Nothing, ICC_FPEN_MIN_END_OF_LINE_GE:=Nothing, _
+                    VISUALIZZA_CONDUTTURA:=False, LINK_TO_MATERIAL:=lcMATERIAL, LINK_TO_INSULATOR:=lcDevice("LINK_TO_INSULATOR"), LINK_TO_CABLE_TYPE:=lcDevice("ID_CABLE_TYPE"), _
+                    LINK_TO_INSTALLATION_GROUP:=lcDevice("ID_INSTALLATION_GROUP"), LINK_TO_INSTALLATION_TYPE:=lcDevice("ID_INSTALLATION_TYPE"), Temperature:=lcDevice("Temperature"), _
+                    K_TEMPERATURE:=lcK_TEMP, GROUPED_CIRCUITS:=lcDevice("GROUPED_CIRCUITS"), K_GROUPING:=lcK_GROUPING, N_PASS:=lcDevice("NPASS"), K_USER:=lcDevice("K_USER"), _
+                    LINK_TO_UPSTREAM:=lcDevice("LINK_TO_UPSTREAM"), LINK_TO_DOWNSTREAM:=lcDevice("LINK_TO_DOWNSTREAM"), LINK_INTERNAL:=lcDevice("LINK_INTERNAL"), _
+                    LINK_SECTION_F:=lcDevice("LINK_SECTION_F"), LINK_NUMBER_OF_F:=lcDevice("LINK_NUMBER_OF_F"), LINK_SECTION_N:=lcDevice("LINK_SECTION_N"), LINK_NUMBER_OF_N:=lcDevice("LINK_NUMBER_OF_N"), _
+                    LINK_SECTION_PE:=lcDevice("LINK_SECTION_PE"), LINK_NUMBER_OF_PE:=lcDevice("LINK_NUMBER_OF_PE"), LINK_SECTION_PEN:=Nothing, LINK_NUMBER_OF_PEN:=Nothing, _
+                    LINK_SECTION_INTERNAL_F:=Nothing, LINK_SECTION_INTERNAL_PAR_F:=Nothing, LINK_SECTION_INTERNAL_N:=Nothing, LINK_SECTION_INTERNAL_PAR_N:=Nothing, _
+                    IZ_RATED_F:=Nothing, IZ_REAL_F:=Nothing, IZ_RATED_N:=Nothing, IZ_REAL_N:=Nothing, IZ_RATED_PEN:=Nothing, IZ_REAL_PEN:=Nothing, _
+                    DROP_VOLTAGE_REAL:=Nothing, DROP_VOLTAGE_MAX_LINE:=lcDevice("DROP_VOLTAGE_MAX_LINE"), PERCENTAGE:=Nothing, PERCENTAGE_TOTAL:=Nothing, _
+                    ID_SYMBOL:=lcID_SYMBOL, ID_POLES:=lcDevice("ID_POLES"), ID_ELECTRONIC:=lcID_ELECTRONIC, IN_FIGLI:=Nothing, CURRENT_SWITCH:=Nothing, _
+                    DESCRI_ART:=lcDESCRI_ART, ARTICLE:=lcArticle, DIFF:=lcDiff, ID_ADJUSTING_PHASE_CALIBRATION:=lcID_ADJUSTING_PHASE_CALIBRATION, _
+                    VALUE_ADJUSTING_PHASE_CALIBRATION:=lcDevice("VALUE_ADJUSTING_PHASE_CALIBRATION"), RATED_CURRENT:=lcRATED_CURRENT, RATED_CURRENT_N:=lcRATED_CURRENT_N, _
+                    PROTEZIONE_NEUTRO:=lcDevice("PROTEZIONE_NEUTRO"), ID_ADJUSTING_MAGNETIC:=lcID_ADJUSTING_MAGNETIC, ADJUSTING_MAGNETIC:=lcDevice("ADJUSTING_MAGNETIC"), _
+                    MAGNETIC_DELAY:=lcDevice("MAGNETIC_DELAY"), ID_RESIDUAL_CURRENT:=lcID_RESIDUAL_CURRENT, VALUE_RESIDUAL_CURRENT:=lcDevice("VALUE_RESIDUAL_CURRENT"), _
+                    DELAY_RESIDUAL_CURRENT:=lcDevice("DELAY_RESIDUAL_CURRENT"), TEMPO_TERMICO:=lcDevice("TEMPO_TERMICO"), ENERGIA_COSTANTE:=CBool(lcDevice("ENERGIA_COSTANTE")), PI:=lcPI, _
+                    BACK_UP_SELE:=lcBACK_UP_SELE, BACK_UP_SELE_NONNO:=Nothing, BACKUP:=False, BACKUP_VALUE:=Nothing, SELETTIVITA_H_L:=Nothing, SELETTIVITA_VALUE:=Nothing, _
+                    TERMINALS:=CBool(lcDevice("TERMINALS")), CODE_TERMINAL:=Nothing, DIM_TERMINAL:=Nothing, ARTICLE_BLOCKED:=CBool(lcDevice("ARTICLE_BLOCKED")), _
+                    SECTION_BLOCKED:=CBool(lcDevice("SECTION_BLOCKED")), GROUP:=lcGROUP, KEY_BLINDO:=lcKEY_BLINDO, Earthing_System:=lcEarthingSystem, UPS:=Nothing, TRF_BT:=Nothing, _
+                    VOLTAGE_1F:=lcDicPlant("Voltage_1F"), BLINDO_KEY:=lcBLINDO_KEY, BLINDO_COSTRUTTORE:=Nothing, POWER_DISSIPATED:=Nothing, POWER_DISSIPATED_REDUCED:=Nothing, _
+                    K_REDUCTION_DISSIPATION:=Nothing, X100TOTSUP:=False, SIGLA_CAVO:=Nothing, INTERBLOCCO:=Nothing)
+            Next
+            Ins2Log("Converter.Insert2TIS_PRODUCT_LEGEND_DATI", "End procedure")
+            Return True
+        Catch ex As System.Exception
+            Ins2Log("Converter.Insert2TIS_PRODUCT_LEGEND_DATI", String.Concat("============== EXEPTION  ==============", ex.Message, vbCr, ex.StackTrace.ToString))
+            Return False
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Writes the TIS_GE_LEGEND_DATI row of the generator whose block is in lcID_BLOCCO_GE, from the
+    ''' first DATI_GE row of the option database; the values that DATI_GE does not hold stay empty.
+    ''' Nothing is written when the plant has no generator.
+    ''' </summary>
+    Private Function Insert2TIS_GE_LEGEND_DATI() As Boolean
+        Try
+            Ins2Log("Converter.Insert2TIS_GE_LEGEND_DATI", "Start procedure")
+            If lcID_BLOCCO_GE <> -1 Then
+                Dim lcTIS_GE_LEGEND_DATITableAdapter As New TIS_GE_LEGEND_DATITableAdapter
+                lcTIS_GE_LEGEND_DATITableAdapter.Connection.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + lcDBProjectPathWorking
+                Dim lcGE As DataRow = lcdtDATI_GE_SRC.Rows(0)
+                lcDevice2Find = lcID_BLOCCO_GE
+                Dim lcGeDevice As Dictionary(Of String, Object) = Array.Find(lcDicDevices, AddressOf Find_ID_BLOCCO)
+                lcTIS_GE_LEGEND_DATITableAdapter.Insert(lcID_BLOCCO_GE, 1, lcGeDevice("LINE_PHASES"), lcDicPlant("Voltage_3F"), lcGE("Sng_NOMINALE"), Nothing, lcGE("Sta_APPARENTE"), lcGE("COS_PHI"), Nothing, _
+                    lcGE("X_SUBTRANSITORIA_X100"), Nothing, lcGE("X_TRANSITORIA_X100"), Nothing, lcGE("X_OMOPOLARE_X100"), Nothing, lcGE("R_FASE_X100"), Nothing, lcGE("R_OMOPOLARE_X100"), Nothing, _
+                    Nothing, Nothing, Nothing, False, Nothing, Nothing, Nothing)
+            End If
+            Ins2Log("Converter.Insert2TIS_GE_LEGEND_DATI", "End procedure")
+            Return True
+        Catch ex As System.Exception
+            Ins2Log("Converter.Insert2TIS_GE_LEGEND_DATI", String.Concat("============== EXEPTION  ==============", ex.Message, vbCr, ex.StackTrace.ToString))
+            Return False
+        End Try
+    End Function
 
 End Class

@@ -585,7 +585,7 @@ Partial Public Class Converter
             ' With nothing selected there is no lookup, and NOME_FILE stays empty.
             If Configurazione > 0 Then
                 ' The row field is compared to the Integer total without a typed conversion.
-                Dim BLOCCHI_AUS As EnumerableRowCollection(Of DataRow) = From Row In lcdtTIS_BLOCCHI_AUSILIARI_SRC Where Row("ID_TIS_BLOCCHI_AUSILIARI") = Configurazione Select Row
+                Dim BLOCCHI_AUS As EnumerableRowCollection(Of DataRow) = From Row In lcdtTIS_BLOCCHI_AUSILIARI_SRC Where Row("Num_Blocco_AUX") = Configurazione Select Row
                 ' When several rows match, the last one read wins. When none match, NOME_FILE
                 ' stays empty and the function still returns True.
                 For Each r As DataRow In BLOCCHI_AUS

@@ -424,8 +424,8 @@ Partial Public Class Converter
     ''' and a factor of 26 / 40 = 0.65. MOTORI reports whether any motor power is present.
     ''' </summary>
     Private Function ConvertionPMotori(ByRef MOTORI As Boolean, _
-                                       ByVal PMotori As Single, _
-                                       ByVal KMotori As Single) As Boolean
+                                       ByRef PMotori As Single, _
+                                       ByRef KMotori As Single) As Boolean
 
         Dim lcSumPMotori As Single
         Dim lcTotalPMotori As Single

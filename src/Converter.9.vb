@@ -59,14 +59,14 @@ Partial Public Class Converter
 
 
                 Dim rows = From myframe In lcdtANA_TIS_SEARCH_SRC _
-                           Where myframe("ARTICLE").ToString = ARTICLE And myframe("DIFF").ToString = DIFF _
+                           Where myframe("CODE_ART").ToString = ARTICLE And myframe("CODE_ART_DIFF").ToString = DIFF _
                            Select myframe
 
                 ' In the main table an empty DIFF is stored as "00". The light and user tables
                 ' instead ignore DIFF when it is empty.
                 If DIFF = "" Then
                     rows = From myframe In lcdtANA_TIS_SEARCH_SRC _
-                          Where myframe("ARTICLE").ToString = ARTICLE And myframe("DIFF").ToString = "00" _
+                          Where myframe("CODE_ART").ToString = ARTICLE And myframe("CODE_ART_DIFF").ToString = "00" _
                           Select myframe
                 End If
 
@@ -141,7 +141,7 @@ Partial Public Class Converter
                                        myframe("MIN_INTERRUPTING") <= lcVoltage And _
                                        myframe("MAX_INTERRUPTING") >= lcVoltage And _
                                        myframe("TYPE_STATION") = "AC5" And _
-                                       myframe("NORM") = PANEL_NORMA _
+                                       myframe("NORME") = PANEL_NORMA _
                                  Select myframe
 
                     ' A PANEL_ICU_UCS other than "ICU" or "ICS" leaves PI untouched. With several
@@ -167,7 +167,7 @@ Partial Public Class Converter
                                                   myframe("MIN_INTERRUPTING") <= lcVoltage And _
                                                   myframe("MAX_INTERRUPTING") >= lcVoltage And _
                                                   myframe("TYPE_STATION") = "AC5" And _
-                                                  myframe("NORM") = PANEL_NORMA _
+                                                  myframe("NORME") = PANEL_NORMA _
                                             Select myframe
 
                         For Each fram In rowsPI
@@ -184,12 +184,12 @@ Partial Public Class Converter
 
                     If DIFF = "" Then
                         rows = From myframe In lcdtANA_TIS_SEARCH_LIGHT_SRC _
-                              Where myframe("ARTICLE").ToString = ARTICLE _
+                              Where myframe("CODE_ART").ToString = ARTICLE _
                               Select myframe
 
                     Else
                         rows = From myframe In lcdtANA_TIS_SEARCH_LIGHT_SRC _
-                              Where myframe("ARTICLE").ToString = ARTICLE And myframe("DIFF").ToString = DIFF _
+                              Where myframe("CODE_ART").ToString = ARTICLE And myframe("CODE_ART_DIFF").ToString = DIFF _
                               Select myframe
 
                     End If
@@ -222,12 +222,12 @@ Partial Public Class Converter
 
                         If DIFF = "" Then
                             rows = From myframe In lcdtANA_TIS_SEARCH_USER_SRC _
-                                  Where myframe("ARTICLE").ToString = ARTICLE _
+                                  Where myframe("CODE_ART").ToString = ARTICLE _
                                   Select myframe
 
                         Else
                             rows = From myframe In lcdtANA_TIS_SEARCH_USER_SRC _
-                                  Where myframe("ARTICLE").ToString = ARTICLE And myframe("DIFF").ToString = DIFF _
+                                  Where myframe("CODE_ART").ToString = ARTICLE And myframe("CODE_ART_DIFF").ToString = DIFF _
                                   Select myframe
 
                         End If
@@ -341,7 +341,7 @@ Partial Public Class Converter
             End Select
 
             Dim rows = From myframe In lcdtTIS_CABLES_SRC _
-                        Where myframe("STANDARD") = Standard And myframe("ID_CABLES_TYPE") = ID_CABLES_TYPE And myframe("ID_INSTALLATION_TYPE") = ID_INSTALLATION_TYPE And myframe("INSULATOR") = INSULATOR And myframe("POLES") = KEY_POLES _
+                        Where myframe("STANDARD") = Standard And myframe("ID_CABLE_TYPE") = ID_CABLES_TYPE And myframe("ID_INSTALLATION_TYPE") = ID_INSTALLATION_TYPE And myframe("INSULATOR") = INSULATOR And myframe("N_CABLES") = KEY_POLES _
                         Select myframe
 
             ' Last matching cable row wins. With no match, both keys stay 0 and the lookups below
@@ -352,7 +352,7 @@ Partial Public Class Converter
             Next
 
             Dim rowsK_TEMP = From myframe In lcdtTIS_K_Temp_SRC _
-                       Where myframe("KEY_TEMPERATURE") = KEY_TEMPERATURE And myframe("MATERIAL") = MATERIAL And myframe("TEMPERATURE") = TEMPERATURE _
+                       Where myframe("KEY_TEMPERATURE") = KEY_TEMPERATURE And myframe("MATERIAL") = MATERIAL And myframe("VALORE_TEMPERATURE") = TEMPERATURE _
                        Select myframe
 
             For Each fram In rowsK_TEMP
@@ -419,18 +419,18 @@ Partial Public Class Converter
             ' sets both flags.
             If KEY_N_PASS_FLAG Then
                 rowsK_GROUPING = From myframe In lcdtTIS_KEY_GROUP_SRC _
-                                         Where myframe("KEY_GROUP") = KEY_GROUPING And myframe("N_PASS") = N_PASS And myframe("GROUPED_CIRCUITS") = GROUPED_CIRCUITS _
+                                         Where myframe("KEY_GROUPING") = KEY_GROUPING And myframe("N_PASS") = N_PASS And myframe("N_CIRCUITS") = GROUPED_CIRCUITS _
                                          Select myframe
             Else
 
                 If KEY_DISTANCE_FLAG Then
                     rowsK_GROUPING = From myframe In lcdtTIS_KEY_GROUP_SRC _
-                                         Where myframe("KEY_GROUP") = KEY_GROUPING And myframe("DISTANCE") = DISTANCE And myframe("GROUPED_CIRCUITS") = GROUPED_CIRCUITS _
+                                         Where myframe("KEY_GROUPING") = KEY_GROUPING And myframe("DISTANCE") = DISTANCE And myframe("N_CIRCUITS") = GROUPED_CIRCUITS _
                                          Select myframe
 
                 Else
                     rowsK_GROUPING = From myframe In lcdtTIS_KEY_GROUP_SRC _
-                                         Where myframe("KEY_GROUP") = KEY_GROUPING And myframe("GROUPED_CIRCUITS") = GROUPED_CIRCUITS _
+                                         Where myframe("KEY_GROUPING") = KEY_GROUPING And myframe("N_CIRCUITS") = GROUPED_CIRCUITS _
                                          Select myframe
 
                 End If

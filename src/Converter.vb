@@ -291,8 +291,8 @@ Partial Public Class Converter
 
 #Region "Event"
 
-    Public Event Operation_InAction(ByVal enOperation As enOperation, ByVal enSuboperation As enSubOperation)
-    Public Event ImportDevice(ByVal DeviceCount As Integer)
+    Public Event Operation_InAction As Operation_InActionEventHandler
+    Public Event ImportDevice As ImportDeviceEventHandler
 #End Region
 
 #Region "Enuum"

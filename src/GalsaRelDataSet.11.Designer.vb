@@ -238,6 +238,12 @@ Partial Public Class GalsaRelDataSet
         
         Private columnSINGLE_POLE As Global.System.Data.DataColumn
         
+        Private columnMIN_INTERRUPTING As Global.System.Data.DataColumn
+        
+        Private columnMAX_INTERRUPTING As Global.System.Data.DataColumn
+        
+        Private columnTYPE_STATION As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()

@@ -28,6 +28,9 @@ Partial Public Class GalsaRelDataSet
             Me.columnICU = MyBase.Columns("ICU")
             Me.columnICS = MyBase.Columns("ICS")
             Me.columnSINGLE_POLE = MyBase.Columns("SINGLE_POLE")
+            Me.columnMIN_INTERRUPTING = MyBase.Columns("MIN_INTERRUPTING")
+            Me.columnMAX_INTERRUPTING = MyBase.Columns("MAX_INTERRUPTING")
+            Me.columnTYPE_STATION = MyBase.Columns("TYPE_STATION")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -47,6 +50,12 @@ Partial Public Class GalsaRelDataSet
             MyBase.Columns.Add(Me.columnICS)
             Me.columnSINGLE_POLE = New Global.System.Data.DataColumn("SINGLE_POLE", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSINGLE_POLE)
+            Me.columnMIN_INTERRUPTING = New Global.System.Data.DataColumn("MIN_INTERRUPTING", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMIN_INTERRUPTING)
+            Me.columnMAX_INTERRUPTING = New Global.System.Data.DataColumn("MAX_INTERRUPTING", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMAX_INTERRUPTING)
+            Me.columnTYPE_STATION = New Global.System.Data.DataColumn("TYPE_STATION", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTYPE_STATION)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnID_SEARCH, Me.columnVOLTAGE, Me.columnPOLES, Me.columnNORME}, true))
             Me.columnID_SEARCH.AllowDBNull = false
             Me.columnVOLTAGE.AllowDBNull = false

@@ -3,7 +3,7 @@ Partial Public Class GalsaRelDataSet
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-    Friend Sub InitVars(ByVal initTable As Boolean)
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
         Me.tableANA_BLOCCO = CType(MyBase.Tables("ANA_BLOCCO"),ANA_BLOCCODataTable)
         If (initTable = true) Then
             If (Not (Me.tableANA_BLOCCO) Is Nothing) Then

@@ -93,6 +93,8 @@ Partial Public Class GalsaRelDataSet
         
         Private columnK_TEMPERATURE As Global.System.Data.DataColumn
         
+        Private columnMATERIAL As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
@@ -259,6 +261,7 @@ Partial Public Class GalsaRelDataSet
             Me.columnVALORE_TEMPERATURE = MyBase.Columns("VALORE_TEMPERATURE")
             Me.columnVALUE_DEFAULT = MyBase.Columns("VALUE_DEFAULT")
             Me.columnK_TEMPERATURE = MyBase.Columns("K_TEMPERATURE")
+            Me.columnMATERIAL = MyBase.Columns("MATERIAL")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -278,6 +281,8 @@ Partial Public Class GalsaRelDataSet
             MyBase.Columns.Add(Me.columnVALUE_DEFAULT)
             Me.columnK_TEMPERATURE = New Global.System.Data.DataColumn("K_TEMPERATURE", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnK_TEMPERATURE)
+            Me.columnMATERIAL = New Global.System.Data.DataColumn("MATERIAL", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMATERIAL)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCOUNTER}, true))
             Me.columnCOUNTER.AllowDBNull = false
             Me.columnCOUNTER.Unique = true
