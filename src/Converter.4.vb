@@ -349,16 +349,16 @@ Partial Public Class Converter
 
             'VOLTAGE_3F
             Dim VOLTAGE_3F As Nullable(Of Integer)
-            VOLTAGE_3F = lcDicPlant("Voltage_3F")
+            VOLTAGE_3F = CInt(lcDicPlant("Voltage_3F"))
             ' Kept in a field so that later conversion steps can read the project's three-phase
             ' voltage.
             lcTIS_CONFIG_PROJECT_Voltage_3F = VOLTAGE_3F
             'VOLTAGE_1F
             Dim VOLTAGE_1F As Nullable(Of Integer)
-            VOLTAGE_1F = lcDicPlant("Voltage_1F")
+            VOLTAGE_1F = CInt(lcDicPlant("Voltage_1F"))
             'perdita x cavo
             Dim DROP_VOLTAGE_PLANT As Nullable(Of Single)
-            DROP_VOLTAGE_PLANT = lcDicPlant("DROP_VOLTAGE_PLANT")
+            DROP_VOLTAGE_PLANT = CSng(lcDicPlant("DROP_VOLTAGE_PLANT"))
 
             'DROP_A
             Dim DROP_A As Nullable(Of Double)
@@ -612,8 +612,8 @@ Partial Public Class Converter
                         DS_TIS_WH_LEGEND_DATI.Connection.ConnectionString = connectioStr
                         Dim ID_BLOCCO As Nullable(Of Integer) = lcCurrent_ID_BLOCCO
                         Dim SECTION As String = ""
-                        Dim ICC3F As Nullable(Of Single) = lcDicPlant("Icc3F")
-                        Dim ICCFN As Nullable(Of Single) = lcDicPlant("IccFN")
+                        Dim ICC3F As Nullable(Of Single) = CSng(lcDicPlant("Icc3F"))
+                        Dim ICCFN As Nullable(Of Single) = CSng(lcDicPlant("IccFN"))
                         ' The phase-to-neutral fault current has a floor of 1.5; for example, 1.2
                         ' is stored as 1.5.
                         If ICCFN < 1.5 Then

@@ -605,9 +605,9 @@ Partial Public Class Converter
                     Return False
                 End If
 
-                lcTIS_PRODUCT_LEGEND_DATITableAdapter.Insert(PRODUCT_ID:=lcDevice("ID_BLOCCO"), TRF:=lcDevice("N_TRF"), GE:=lcDevice("GE"), VOLTAGE_3F:=lcDicPlant("Voltage_3F"), PE_N_SEPARATED:=False, _
-                    Description:=lcDevice("Description"), NOTE:=lcDevice("NOTE"), LINE_PHASES:=lcDevice("LINE_PHASES"), ID_CARICO:=Nothing, POWER:=lcDevice("POWER"), KU:=lcDevice("KU"), KC:=lcDevice("KC"), _
-                    REAL_POWER:=Nothing, UNITA:=lcDevice("UNITA"), CURRENT:=lcDevice("CURRENT"), COS_PHI_MEDIO:=lcDevice("COS_PHI_MEDIO"), RENDIMENTO:=Nothing, ARMONICHE:=False, _
+                lcTIS_PRODUCT_LEGEND_DATITableAdapter.Insert(PRODUCT_ID:=CInt(lcDevice("ID_BLOCCO")), TRF:=CInt(lcDevice("N_TRF")), GE:=CInt(lcDevice("GE")), VOLTAGE_3F:=CInt(lcDicPlant("Voltage_3F")), PE_N_SEPARATED:=False, _
+                    Description:=lcDevice("Description"), NOTE:=lcDevice("NOTE"), LINE_PHASES:=lcDevice("LINE_PHASES"), ID_CARICO:=Nothing, POWER:=CSng(lcDevice("POWER")), KU:=CSng(lcDevice("KU")), KC:=CSng(lcDevice("KC")), _
+                    REAL_POWER:=Nothing, UNITA:=lcDevice("UNITA"), CURRENT:=CSng(lcDevice("CURRENT")), COS_PHI_MEDIO:=CSng(lcDevice("COS_PHI_MEDIO")), RENDIMENTO:=Nothing, ARMONICHE:=False, _
                     RATED_POWER_P:=Nothing, RATED_POWER_Q:=Nothing, SFASAMENTO_L1:=Nothing, SFASAMENTO_L2:=Nothing, SFASAMENTO_L3:=Nothing, _
                     REAL_CURRENT_L1:=Nothing, REAL_CURRENT_L2:=Nothing, REAL_CURRENT_L3:=Nothing, REAL_CURRENT_N:=Nothing, COS_PHI_L1:=Nothing, COS_PHI_L2:=Nothing, COS_PHI_L3:=Nothing, _
                     I_L1_A:=Nothing, I_L2_A:=Nothing, I_L3_A:=Nothing, I_L1_R:=Nothing, I_L2_R:=Nothing, I_L3_R:=Nothing, SIN_PHI_L1:=Nothing, SIN_PHI_L2:=Nothing, SIN_PHI_L3:=Nothing, _
@@ -620,25 +620,25 @@ Partial Public Class Converter
                     ICC_FPE_MAX_BEGIN_OF_LINE_GE:=Nothing, ICC_FPE_MAX_END_OF_LINE_GE:=Nothing, ICC_FPEN_MAX_BEGIN_OF_LINE_GE:=Nothing, ICC_FPEN_MAX_END_OF_LINE_GE:=Nothing, _
                     ICC_FF_MIN_BEGIN_OF_LINE_GE:=Nothing, ICC_FF_MIN_END_OF_LINE_GE:=Nothing, ICC_FN_MIN_BEGIN_OF_LINE_GE:=Nothing, ICC_FN_MIN_END_OF_LINE_GE:=Nothing, _
                     ICC_FPE_MIN_BEGIN_OF_LINE_GE:=Nothing, ICC_FPE_MIN_END_OF_LINE_GE:=Nothing, ICC_FPEN_MIN_BEGIN_OF_LINE_GE:=Nothing, ICC_FPEN_MIN_END_OF_LINE_GE:=Nothing, _
-                    VISUALIZZA_CONDUTTURA:=False, LINK_TO_MATERIAL:=lcMATERIAL, LINK_TO_INSULATOR:=lcDevice("LINK_TO_INSULATOR"), LINK_TO_CABLE_TYPE:=lcDevice("ID_CABLE_TYPE"), _
-                    LINK_TO_INSTALLATION_GROUP:=lcDevice("ID_INSTALLATION_GROUP"), LINK_TO_INSTALLATION_TYPE:=lcDevice("ID_INSTALLATION_TYPE"), Temperature:=lcDevice("Temperature"), _
-                    K_TEMPERATURE:=lcK_TEMP, GROUPED_CIRCUITS:=lcDevice("GROUPED_CIRCUITS"), K_GROUPING:=lcK_GROUPING, N_PASS:=lcDevice("NPASS"), K_USER:=lcDevice("K_USER"), _
-                    LINK_TO_UPSTREAM:=lcDevice("LINK_TO_UPSTREAM"), LINK_TO_DOWNSTREAM:=lcDevice("LINK_TO_DOWNSTREAM"), LINK_INTERNAL:=lcDevice("LINK_INTERNAL"), _
-                    LINK_SECTION_F:=lcDevice("LINK_SECTION_F"), LINK_NUMBER_OF_F:=lcDevice("LINK_NUMBER_OF_F"), LINK_SECTION_N:=lcDevice("LINK_SECTION_N"), LINK_NUMBER_OF_N:=lcDevice("LINK_NUMBER_OF_N"), _
-                    LINK_SECTION_PE:=lcDevice("LINK_SECTION_PE"), LINK_NUMBER_OF_PE:=lcDevice("LINK_NUMBER_OF_PE"), LINK_SECTION_PEN:=Nothing, LINK_NUMBER_OF_PEN:=Nothing, _
+                    VISUALIZZA_CONDUTTURA:=False, LINK_TO_MATERIAL:=lcMATERIAL, LINK_TO_INSULATOR:=lcDevice("LINK_TO_INSULATOR"), LINK_TO_CABLE_TYPE:=CShort(lcDevice("ID_CABLE_TYPE")), _
+                    LINK_TO_INSTALLATION_GROUP:=CShort(lcDevice("ID_INSTALLATION_GROUP")), LINK_TO_INSTALLATION_TYPE:=CShort(lcDevice("ID_INSTALLATION_TYPE")), Temperature:=CShort(lcDevice("Temperature")), _
+                    K_TEMPERATURE:=lcK_TEMP, GROUPED_CIRCUITS:=CShort(lcDevice("GROUPED_CIRCUITS")), K_GROUPING:=lcK_GROUPING, N_PASS:=CInt(lcDevice("NPASS")), K_USER:=CSng(lcDevice("K_USER")), _
+                    LINK_TO_UPSTREAM:=CSng(lcDevice("LINK_TO_UPSTREAM")), LINK_TO_DOWNSTREAM:=CSng(lcDevice("LINK_TO_DOWNSTREAM")), LINK_INTERNAL:=CSng(lcDevice("LINK_INTERNAL")), _
+                    LINK_SECTION_F:=CDbl(lcDevice("LINK_SECTION_F")), LINK_NUMBER_OF_F:=CInt(lcDevice("LINK_NUMBER_OF_F")), LINK_SECTION_N:=CSng(lcDevice("LINK_SECTION_N")), LINK_NUMBER_OF_N:=CInt(lcDevice("LINK_NUMBER_OF_N")), _
+                    LINK_SECTION_PE:=CSng(lcDevice("LINK_SECTION_PE")), LINK_NUMBER_OF_PE:=CInt(lcDevice("LINK_NUMBER_OF_PE")), LINK_SECTION_PEN:=Nothing, LINK_NUMBER_OF_PEN:=Nothing, _
                     LINK_SECTION_INTERNAL_F:=Nothing, LINK_SECTION_INTERNAL_PAR_F:=Nothing, LINK_SECTION_INTERNAL_N:=Nothing, LINK_SECTION_INTERNAL_PAR_N:=Nothing, _
                     IZ_RATED_F:=Nothing, IZ_REAL_F:=Nothing, IZ_RATED_N:=Nothing, IZ_REAL_N:=Nothing, IZ_RATED_PEN:=Nothing, IZ_REAL_PEN:=Nothing, _
-                    DROP_VOLTAGE_REAL:=Nothing, DROP_VOLTAGE_MAX_LINE:=lcDevice("DROP_VOLTAGE_MAX_LINE"), PERCENTAGE:=Nothing, PERCENTAGE_TOTAL:=Nothing, _
-                    ID_SYMBOL:=lcID_SYMBOL, ID_POLES:=lcDevice("ID_POLES"), ID_ELECTRONIC:=lcID_ELECTRONIC, IN_FIGLI:=Nothing, CURRENT_SWITCH:=Nothing, _
+                    DROP_VOLTAGE_REAL:=Nothing, DROP_VOLTAGE_MAX_LINE:=CSng(lcDevice("DROP_VOLTAGE_MAX_LINE")), PERCENTAGE:=Nothing, PERCENTAGE_TOTAL:=Nothing, _
+                    ID_SYMBOL:=lcID_SYMBOL, ID_POLES:=CInt(lcDevice("ID_POLES")), ID_ELECTRONIC:=lcID_ELECTRONIC, IN_FIGLI:=Nothing, CURRENT_SWITCH:=Nothing, _
                     DESCRI_ART:=lcDESCRI_ART, ARTICLE:=lcArticle, DIFF:=lcDiff, ID_ADJUSTING_PHASE_CALIBRATION:=lcID_ADJUSTING_PHASE_CALIBRATION, _
-                    VALUE_ADJUSTING_PHASE_CALIBRATION:=lcDevice("VALUE_ADJUSTING_PHASE_CALIBRATION"), RATED_CURRENT:=lcRATED_CURRENT, RATED_CURRENT_N:=lcRATED_CURRENT_N, _
-                    PROTEZIONE_NEUTRO:=lcDevice("PROTEZIONE_NEUTRO"), ID_ADJUSTING_MAGNETIC:=lcID_ADJUSTING_MAGNETIC, ADJUSTING_MAGNETIC:=lcDevice("ADJUSTING_MAGNETIC"), _
-                    MAGNETIC_DELAY:=lcDevice("MAGNETIC_DELAY"), ID_RESIDUAL_CURRENT:=lcID_RESIDUAL_CURRENT, VALUE_RESIDUAL_CURRENT:=lcDevice("VALUE_RESIDUAL_CURRENT"), _
-                    DELAY_RESIDUAL_CURRENT:=lcDevice("DELAY_RESIDUAL_CURRENT"), TEMPO_TERMICO:=lcDevice("TEMPO_TERMICO"), ENERGIA_COSTANTE:=CBool(lcDevice("ENERGIA_COSTANTE")), PI:=lcPI, _
+                    VALUE_ADJUSTING_PHASE_CALIBRATION:=CSng(lcDevice("VALUE_ADJUSTING_PHASE_CALIBRATION")), RATED_CURRENT:=lcRATED_CURRENT, RATED_CURRENT_N:=lcRATED_CURRENT_N, _
+                    PROTEZIONE_NEUTRO:=CInt(lcDevice("PROTEZIONE_NEUTRO")), ID_ADJUSTING_MAGNETIC:=lcID_ADJUSTING_MAGNETIC, ADJUSTING_MAGNETIC:=CSng(lcDevice("ADJUSTING_MAGNETIC")), _
+                    MAGNETIC_DELAY:=CSng(lcDevice("MAGNETIC_DELAY")), ID_RESIDUAL_CURRENT:=lcID_RESIDUAL_CURRENT, VALUE_RESIDUAL_CURRENT:=CSng(lcDevice("VALUE_RESIDUAL_CURRENT")), _
+                    DELAY_RESIDUAL_CURRENT:=CSng(lcDevice("DELAY_RESIDUAL_CURRENT")), TEMPO_TERMICO:=CSng(lcDevice("TEMPO_TERMICO")), ENERGIA_COSTANTE:=CBool(lcDevice("ENERGIA_COSTANTE")), PI:=lcPI, _
                     BACK_UP_SELE:=lcBACK_UP_SELE, BACK_UP_SELE_NONNO:=Nothing, BACKUP:=False, BACKUP_VALUE:=Nothing, SELETTIVITA_H_L:=Nothing, SELETTIVITA_VALUE:=Nothing, _
                     TERMINALS:=CBool(lcDevice("TERMINALS")), CODE_TERMINAL:=Nothing, DIM_TERMINAL:=Nothing, ARTICLE_BLOCKED:=CBool(lcDevice("ARTICLE_BLOCKED")), _
                     SECTION_BLOCKED:=CBool(lcDevice("SECTION_BLOCKED")), GROUP:=lcGROUP, KEY_BLINDO:=lcKEY_BLINDO, Earthing_System:=lcEarthingSystem, UPS:=Nothing, TRF_BT:=Nothing, _
-                    VOLTAGE_1F:=lcDicPlant("Voltage_1F"), BLINDO_KEY:=lcBLINDO_KEY, BLINDO_COSTRUTTORE:=Nothing, POWER_DISSIPATED:=Nothing, POWER_DISSIPATED_REDUCED:=Nothing, _
+                    VOLTAGE_1F:=CInt(lcDicPlant("Voltage_1F")), BLINDO_KEY:=lcBLINDO_KEY, BLINDO_COSTRUTTORE:=Nothing, POWER_DISSIPATED:=Nothing, POWER_DISSIPATED_REDUCED:=Nothing, _
                     K_REDUCTION_DISSIPATION:=Nothing, X100TOTSUP:=False, SIGLA_CAVO:=Nothing, INTERBLOCCO:=Nothing)
             Next
             Ins2Log("Converter.Insert2TIS_PRODUCT_LEGEND_DATI", "End procedure")
@@ -663,8 +663,8 @@ Partial Public Class Converter
                 Dim lcGE As DataRow = lcdtDATI_GE_SRC.Rows(0)
                 lcDevice2Find = lcID_BLOCCO_GE
                 Dim lcGeDevice As Dictionary(Of String, Object) = Array.Find(lcDicDevices, AddressOf Find_ID_BLOCCO)
-                lcTIS_GE_LEGEND_DATITableAdapter.Insert(lcID_BLOCCO_GE, 1, lcGeDevice("LINE_PHASES"), lcDicPlant("Voltage_3F"), lcGE("Sng_NOMINALE"), Nothing, lcGE("Sta_APPARENTE"), lcGE("COS_PHI"), Nothing, _
-                    lcGE("X_SUBTRANSITORIA_X100"), Nothing, lcGE("X_TRANSITORIA_X100"), Nothing, lcGE("X_OMOPOLARE_X100"), Nothing, lcGE("R_FASE_X100"), Nothing, lcGE("R_OMOPOLARE_X100"), Nothing, _
+                lcTIS_GE_LEGEND_DATITableAdapter.Insert(lcID_BLOCCO_GE, 1, lcGeDevice("LINE_PHASES"), CInt(lcDicPlant("Voltage_3F")), CDbl(lcGE("Sng_NOMINALE")), Nothing, CDbl(lcGE("Sta_APPARENTE")), CSng(lcGE("COS_PHI")), Nothing, _
+                    CSng(lcGE("X_SUBTRANSITORIA_X100")), Nothing, CSng(lcGE("X_TRANSITORIA_X100")), Nothing, CSng(lcGE("X_OMOPOLARE_X100")), Nothing, CSng(lcGE("R_FASE_X100")), Nothing, CSng(lcGE("R_OMOPOLARE_X100")), Nothing, _
                     Nothing, Nothing, Nothing, False, Nothing, Nothing, Nothing)
             End If
             Ins2Log("Converter.Insert2TIS_GE_LEGEND_DATI", "End procedure")
