@@ -6,19 +6,10 @@ Imports Mono.Data.Sqlite
 ''' puts beside the tests, of plant files written with TisFileWriter.
 ''' </summary>
 Public Class ConvertFileTests
-    Implements IDisposable
+    Inherits TempFolderTests
 
-    Private ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "GartaLia.Tests." & Guid.NewGuid().ToString("N"))
     Private ReadOnly ZipPath As String = Path.Combine(Folder, "plant.zip")
     Private ReadOnly Conv As New Converter With {.PathTemp = Path.Combine(Folder, "temp")}
-
-    Public Sub New()
-        Directory.CreateDirectory(Folder)
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Directory.Delete(Folder, True)
-    End Sub
 
     ''' <summary>
     ''' Two panels; a root "Incoming" with a "Main breaker", which feeds a "Feeder" on panel 2 with
@@ -63,14 +54,18 @@ Public Class ConvertFileTests
     <Fact>
     Public Sub ConvertFile_ZipsTheFilledProjectAndForcedXmlBesideIt()
         Conv.ForcedMakeXML = True
+        Dim f = NewPlant(0)
+        f.Plant.MotorPowers = {10, 30, 0}
+        f.Plant.MotorFactors = {0.8, 0.6, 0}
 
-        Assert.Equal(Converter.ResultConvert.NoError, Convert(NewPlant(0)))
+        Assert.Equal(Converter.ResultConvert.NoError, Convert(f))
 
         Assert.Equal({"PRJGalsarel.mdb"}, ZipFile.OpenRead(ZipPath).Entries.Select(Function(e) e.Name).ToArray())
         Assert.Equal({"1|1"}, Query("SELECT (SELECT COUNT(*) FROM TIS_CONFIG_PROJECT), (SELECT COUNT(*) FROM ANA_PROJECT)"))
         Assert.Equal({"TN-S|400|230"}, Query("SELECT Earthing_System, Voltage_3F, Voltage_1F FROM TIS_CONFIG_PROJECT"))
         Assert.Equal({"1|Main", "2|Floor"}, Query("SELECT ID_PANEL, Descri FROM TIS_CONFIG_PANELS ORDER BY ID_PANEL"))
-        Assert.Equal({"1|1|630"}, Query("SELECT PRODUCT_ID, TRF_ID, An FROM TIS_TRF_LEGEND_DATI"))
+        ' The motors' total power and their power-weighted factor.
+        Assert.Equal({"1|1|630|40|0.65"}, Query("SELECT PRODUCT_ID, TRF_ID, An, PMotori, KMotori FROM TIS_TRF_LEGEND_DATI"))
         ' The cabin's transformer and output take Incoming and Main breaker; Feeder gets a block of its own.
         Assert.Equal({"1|TRF|1|Incoming|A100", "2|OUT_CAB|1|Main breaker|A160", "3|DEVICE|2|Feeder|U040"},
                      Query("SELECT b.Id_Blocco, b.Block_Type, b.PANEL_ID, p.Description, p.ARTICLE FROM ANA_BLOCCO b JOIN TIS_PRODUCT_LEGEND_DATI p ON p.PRODUCT_ID = b.Id_Blocco ORDER BY b.Id_Blocco"))

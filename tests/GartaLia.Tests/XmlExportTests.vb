@@ -2,18 +2,9 @@
 ''' The XML export (ConvertFile2XMl) of plant files written with TisFileWriter.
 ''' </summary>
 Public Class XmlExportTests
-    Implements IDisposable
+    Inherits TempFolderTests
 
-    Private ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "GartaLia.Tests." & Guid.NewGuid().ToString("N"))
     Private ReadOnly XmlPath As String = Path.Combine(Folder, "plant.xml")
-
-    Public Sub New()
-        Directory.CreateDirectory(Folder)
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Directory.Delete(Folder, True)
-    End Sub
 
     ''' <summary>One panel and one root device, the least a plant needs to be exported.</summary>
     Private Shared Function NewPlant() As TisFileWriter
