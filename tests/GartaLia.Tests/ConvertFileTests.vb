@@ -62,7 +62,7 @@ Public Class ConvertFileTests
 
         Assert.Equal({"PRJGalsarel.mdb"}, ZipFile.OpenRead(ZipPath).Entries.Select(Function(e) e.Name).ToArray())
         Assert.Equal({"1|1"}, Query("SELECT (SELECT COUNT(*) FROM TIS_CONFIG_PROJECT), (SELECT COUNT(*) FROM ANA_PROJECT)"))
-        Assert.Equal({"TN-S|400|230"}, Query("SELECT Earthing_System, Voltage_3F, Voltage_1F FROM TIS_CONFIG_PROJECT"))
+        Assert.Equal({"TN-S|400|230"}, Query("SELECT EARTHING_SYSTEM, VOLTAGE_3F, VOLTAGE_1F FROM TIS_CONFIG_PROJECT"))
         Assert.Equal({"1|Main", "2|Floor"}, Query("SELECT ID_PANEL, Descri FROM TIS_CONFIG_PANELS ORDER BY ID_PANEL"))
         ' The motors' total power and their power-weighted factor.
         Assert.Equal({"1|1|630|40|0.65"}, Query("SELECT PRODUCT_ID, TRF_ID, An, PMotori, KMotori FROM TIS_TRF_LEGEND_DATI"))
@@ -78,13 +78,19 @@ Public Class ConvertFileTests
 
     ''' <summary>
     ''' A TT plant walks the metering cabin instead: its output takes the root device, and the
-    ''' devices below it hang from its block.
+    ''' devices below it hang from its block. Its project row carries the motors' totals.
     ''' </summary>
     <Fact>
     Public Sub ConvertFile_OfTTPlant_WritesTheMeteringCabin()
-        Assert.Equal(Converter.ResultConvert.NoError, Convert(NewPlant(1)))
+        Dim f = NewPlant(1)
+        f.Plant.MotorPowers = {10, 30, 0}
+        f.Plant.MotorFactors = {0.8, 0.6, 0}
+        f.Plant.Project = "Plant A" : f.Plant.Drawing = "DIS-042" : f.Plant.Executor = "M. Rossi"
 
-        Assert.Equal({"TT"}, Query("SELECT Earthing_System FROM TIS_CONFIG_PROJECT"))
+        Assert.Equal(Converter.ResultConvert.NoError, Convert(f))
+
+        Assert.Equal({"TT|400|CDTIB|10000|40|0.65"}, Query("SELECT EARTHING_SYSTEM, VOLTAGE_3F, NAME_SF_PROTECTION, PSC_SC_FAULTcc, Pmotori, pQmotori FROM TIS_CONFIG_PROJECT"))
+        Assert.Equal({"Plant A|DIS-042|M. Rossi"}, Query("SELECT NOME, DISEGNO, ESECUTORE FROM ANA_PROJECT"))
         Assert.Equal({"1"}, Query("SELECT PRODUCT_ID FROM TIS_WH_LEGEND_DATI"))
         Assert.Empty(Query("SELECT * FROM TIS_TRF_LEGEND_DATI"))
         Assert.Equal({"2|OUT_CAB_TT|Incoming", "3|DEVICE|Main breaker", "4|DEVICE|Feeder"},
