@@ -822,7 +822,11 @@ Partial Public Class Converter
             Dim lcTempV As Double = BitConverter.ToDouble(BF, IndexB)
             IndexB += 8
             '.AJUSTING.PHASE.CALIBRATION
-            lcDic.Add("VALUE_ADJUSTING_PHASE_CALIBRATION", lcTempV / ICRSYS)
+            If ICRSYS <> 0 Then
+                lcDic.Add("VALUE_ADJUSTING_PHASE_CALIBRATION", lcTempV / ICRSYS)
+            Else
+                lcDic.Add("VALUE_ADJUSTING_PHASE_CALIBRATION", 0)
+            End If
             '.VALUE.RESIDUAL..CURRENT
             IndexB += 8
             '.Ajusting magnetic 
@@ -837,7 +841,11 @@ Partial Public Class Converter
             Dim lcIcrN As Double = BitConverter.ToDouble(BF, IndexB)
             IndexB += 8
             'TARATURA_MAGNETICA
-            lcDic.Add("ADJUSTING_MAGNETIC", lcIcr / ICRSYS)
+            If ICRSYS <> 0 Then
+                lcDic.Add("ADJUSTING_MAGNETIC", lcIcr / ICRSYS)
+            Else
+                lcDic.Add("ADJUSTING_MAGNETIC", 0)
+            End If
             'PROTEZ_NEUTRO
             If lcIcr <> 0 Then
                 lcDic.Add("PROTEZIONE_NEUTRO", lcIcrN / lcIcr)

@@ -207,7 +207,7 @@ Public Class TisDevice
     Public ConductorsF As Short = 1
     Public ConductorsN As Short = 1
     Public ConductorsPE As Short = 1
-    Public Icrsys As Double = 1           ' must be non-zero
+    Public Icrsys As Double = 1           ' the magnetic calibration
     Public PhaseCalibration As Double     ' VALUE_ADJUSTING_PHASE_CALIBRATION = this / Icrsys
     Public ResidualCurrent As Double
     Public MagneticCurrent As Double      ' ADJUSTING_MAGNETIC = this / Icrsys

@@ -122,6 +122,21 @@ Public Class XmlExportTests
                      devices.Select(Function(d) Values(d, "Description", "ID", "Padre", "PANEL_ID", "NR")).ToArray())
     End Sub
 
+    ''' <summary>The phase and magnetic adjustments are divided by the magnetic calibration; a zero calibration gives 0.</summary>
+    <Theory>
+    <InlineData(2, "2.5 1.5")>
+    <InlineData(0, "0 0")>
+    Public Sub Adjustments_AreDividedByTheMagneticCalibration(icrsys As Double, expected As String)
+        Dim f = NewPlant()
+        f.Devices(0).Icrsys = icrsys
+        f.Devices(0).PhaseCalibration = 5
+        f.Devices(0).MagneticCurrent = 3
+
+        Dim device = Export(f).Element("Interruttore")
+
+        Assert.Equal(expected, Values(device, "VALUE_ADJUSTING_PHASE_CALIBRATION", "ADJUSTING_MAGNETIC"))
+    End Sub
+
     <Theory>
     <InlineData(&H50FFFF)>
     Public Sub VersionBelow510000_IsNotSupported(version As Integer)
