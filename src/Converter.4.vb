@@ -81,6 +81,7 @@ Partial Public Class Converter
                 rootNode.AppendChild(NodoRootPlant)
                 nodo = xmlDoc.CreateElement("Id")
                 nodo.InnerText = i + 1
+                NodoRootPlant.AppendChild(nodo)
                 If lcDicDevices(i).Count > 0 Then
                     For Each Key_Value In lcDicDevices(i)
                         nodo = xmlDoc.CreateElement(Key_Value.Key)

@@ -117,9 +117,9 @@ Public Class XmlExportTests
 
         Dim devices = Export(f).Elements("Interruttore")
 
-        ' Description, ID, Padre, PANEL_ID, and NR (the NR of the device's panel).
-        Assert.Equal({"A 1 0 1 7", "B 2 1 2 9", "C 3 2 2 9", "D 4 1 1 7", "E 5 0 2 9"},
-                     devices.Select(Function(d) Values(d, "Description", "ID", "Padre", "PANEL_ID", "NR")).ToArray())
+        ' Description, the element Id, ID, Padre, PANEL_ID, and NR (the NR of the device's panel).
+        Assert.Equal({"A 1 1 0 1 7", "B 2 2 1 2 9", "C 3 3 2 2 9", "D 4 4 1 1 7", "E 5 5 0 2 9"},
+                     devices.Select(Function(d) Values(d, "Description", "Id", "ID", "Padre", "PANEL_ID", "NR")).ToArray())
     End Sub
 
     ''' <summary>The phase and magnetic adjustments are divided by the magnetic calibration; a zero calibration gives 0.</summary>
