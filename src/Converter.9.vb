@@ -536,9 +536,9 @@ Partial Public Class Converter
                 ' The file is opened in append mode and closed again on every call, so no handle
                 ' stays open between entries.
                 Dim lcFileStream As New StreamWriter(lcFileLog, True)
-                ' "hh" is the 12-hour clock with no AM/PM marker, so a morning entry and an
-                ' afternoon entry can show the same time.
-                Dim lcRow As String = Format(Now, "hh:mm:ss:fff") & vbTab & Procedure & vbTab & String2Log
+                ' "HH" is the 24-hour clock, so a morning entry and an afternoon entry never
+                ' show the same time.
+                Dim lcRow As String = Format(Now, "HH:mm:ss:fff") & vbTab & Procedure & vbTab & String2Log
 
                 lcFileStream.WriteLine(lcRow)
                 lcFileStream.Close()
