@@ -73,8 +73,8 @@ Partial Public Class Converter
                                 Case 1
                                     c_master = 57
                                     c_slave_id = 314
-                                    ' With one of each kind, both first-slot rows add 32, which
-                                    ' gives 64. That is the same total as two of a single kind.
+                                    ' With one of each kind, the two rows add 32 + 64 = 96, the
+                                    ' same total as two of a single kind.
                                     Configurazione = Configurazione + 32
                                 Case 2
                                     c_master = 58
@@ -95,11 +95,11 @@ Partial Public Class Converter
                                 Case 1
                                     c_master = 58
                                     c_slave_id = 312
-                                    Configurazione = Configurazione + 32
+                                    Configurazione = Configurazione + 64
                                 Case 2
                                     c_master = 57
                                     c_slave_id = 312
-                                    Configurazione = Configurazione + 64
+                                    Configurazione = Configurazione + 32
                             End Select
                             Me.lcMODALITA_ACCESSORIDataTable.AddMODALITA_ACCESSORIRow(ID_BLOCCO, c_master, c_slave_id, c_rs1, c_rs2)
                         Next

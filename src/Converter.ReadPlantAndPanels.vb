@@ -553,7 +553,7 @@ Partial Public Class Converter
                 ByteH = BitConverter.ToInt16(BF, IndexB) : IndexB += 2
                 DicPanel.Add("Max_Serie", ByteH)
             Else
-                DicPanel.Add("Max_Serie", ByteH)
+                DicPanel.Add("Max_Serie", 0)
             End If
 
             TotM = 0

@@ -350,7 +350,8 @@ INSERT INTO TIS_KEY_GROUP (COUNTER, STANDARD, DESCRI_STANDARD, KEY_GROUPING, N_C
 INSERT INTO TIS_BLOCCHI_AUSILIARI (Ordine, Num_Blocco_AUX, Descri, Nome_File) VALUES
   (1, 2, 'Shunt trip', 'AUX002.WMF'),
   (2, 32, 'Auxiliary contact', 'AUX032.WMF'),
-  (3, 34, 'Auxiliary contact and shunt trip', 'AUX034.WMF');
+  (3, 34, 'Auxiliary contact and shunt trip', 'AUX034.WMF'),
+  (4, 96, 'Two auxiliary contacts', 'AUX096.WMF');
 INSERT INTO TIS_BLINDO_ZUCCHINI (COUNTER, [KEY], ID_DESCRI, DESCRI, KEY_TEMPERATURE, MATERIAL, FILE_INSTALLATION_TYPE, PORTATA) VALUES
   (1, 'MR160', 1, 'Busbar trunking 160 A', 1, 'AL', 'bus.wmf', 160),
   (2, 'MR250', 1, 'Busbar trunking 250 A', 1, 'AL', 'bus.wmf', 250);

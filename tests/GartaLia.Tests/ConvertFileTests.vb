@@ -152,6 +152,18 @@ Public Class ConvertFileTests
         Assert.Equal({"L2N"}, Query("SELECT LINE_PHASES FROM TIS_PRODUCT_LEGEND_DATI WHERE Description = 'Socket'"))
     End Sub
 
+    ''' <summary>One contact of each kind takes masters 57 and 58 and the block of both slots, 32 + 64.</summary>
+    <Fact>
+    Public Sub OneContactOfEachKind_PicksTheBlockOfBothSlots()
+        Dim f = NewPlant(0)
+        Dim feeder = f.Devices(0).Children(0).Children(0)
+        feeder.QtaScat = 1 : feeder.Access1 = 0
+
+        Assert.Equal(Converter.ResultConvert.NoError, Convert(f))
+
+        Assert.Equal({"AUX096.WMF"}, Query("SELECT WMF_ACCESSORI FROM ANA_BLOCCO WHERE Id_Blocco = 3"))
+    End Sub
+
     <Fact>
     Public Sub UnknownArticle_IsListedInItemNotFound()
         Dim f = NewPlant(0)
